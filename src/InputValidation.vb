@@ -1,6 +1,6 @@
 Imports System.IO
 
-Module InputValidation
+Public Module InputValidation
     Function IsValidPathName(ByVal name As String) As Boolean
         Dim invalidChars As Char() = Path.GetInvalidPathChars()
         If name Is Nothing Then
